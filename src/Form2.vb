@@ -1,0 +1,9 @@
+''' <summary>
+''' About box; its text, icon and layout are set only in InitializeComponent.
+''' </summary>
+Public Class Form2
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+End Class
